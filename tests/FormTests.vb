@@ -47,15 +47,15 @@ Public Class FormTests
         frm.txtRIKIRITU.Text = "95"
         Assert.Empty(CloseDialogs(AddressOf frm.btnOK.PerformClick))
         Assert.True(frm.IsDisposed)
+        Using chset As New FrmCHSet
+            chset.Show()
+            Assert.Equal(12, chset.CheckedListBox1.Items.Count)
+        End Using
 
         DoLoadSetting()
         Assert.Equal(12, G_KOKISUU00)
         Assert.Equal(95, G_RIKIRITU)
         Assert.Equal(0.95, G_PowerRate)
-        Using chset As New FrmCHSet
-            chset.Show()
-            Assert.Equal(12, chset.CheckedListBox1.Items.Count)
-        End Using
     End Sub
 
     <Theory>

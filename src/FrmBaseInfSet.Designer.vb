@@ -11,6 +11,7 @@ Partial Class FrmBaseInfSet
             End If
         Finally
             MyBase.Dispose(disposing)
+            If disposing Then pf18.Dispose()
         End Try
     End Sub
 

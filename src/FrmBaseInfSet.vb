@@ -44,6 +44,13 @@ Public Class FrmBaseInfSet
             Return -3
         End If
 
+        ' A power factor is at most 100 %.
+        If wkRIKIRITU > 100 Then
+            MsgBox(C_ERR_MSG2, MsgBoxStyle.Exclamation, Me.Text)
+            txtRIKIRITU.Focus()
+            Return -4
+        End If
+
 
         ' The globals change only after every check passes, so a rejected entry leaves them as
         ' they were.

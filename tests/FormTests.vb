@@ -62,6 +62,7 @@ Public Class FormTests
     <InlineData("0", "92")>
     <InlineData("90", "92")>
     <InlineData("10", "0")>
+    <InlineData("10", "150")>
     Public Sub BaseInfSetRejectsOutOfRangeEntries(ByVal count As String, ByVal powerFactor As String)
         Using frm As New FrmBaseInfSet
             frm.Show()

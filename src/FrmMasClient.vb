@@ -48,7 +48,7 @@ Public Class FrmMasClient
     ' 登録ボタンのクリック
     '
     '----------------------------------------------------------------------------------
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles CmdSubmit.Click
+    Private Sub CmdSubmit_Click(sender As Object, e As EventArgs) Handles CmdSubmit.Click
 
         Dim strTxt As String, No As Integer
 
@@ -88,7 +88,7 @@ Public Class FrmMasClient
     ' リストボックス選択処理
     '
     '----------------------------------------------------------------------------------
-    Private Sub ListBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstClient.SelectedIndexChanged
+    Private Sub lstClient_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstClient.SelectedIndexChanged
         Dim No As Integer
 
         If lstClient.SelectedIndex = 0 Then

@@ -25,7 +25,7 @@ Partial Class FrmCHSet
         Me.pnlMain = New System.Windows.Forms.Panel
         Me.btnCheckALOn = New System.Windows.Forms.Button
         Me.btnCheckALOff = New System.Windows.Forms.Button
-        Me.CheckedListBox1 = New System.Windows.Forms.CheckedListBox
+        Me.lstCH = New System.Windows.Forms.CheckedListBox
         Me.btnCancel = New System.Windows.Forms.Button
         Me.btnOK = New System.Windows.Forms.Button
         Me.pnlMain.SuspendLayout()
@@ -36,7 +36,7 @@ Partial Class FrmCHSet
         Me.pnlMain.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.pnlMain.Controls.Add(Me.btnCheckALOn)
         Me.pnlMain.Controls.Add(Me.btnCheckALOff)
-        Me.pnlMain.Controls.Add(Me.CheckedListBox1)
+        Me.pnlMain.Controls.Add(Me.lstCH)
         Me.pnlMain.Location = New System.Drawing.Point(4, 2)
         Me.pnlMain.Name = "pnlMain"
         Me.pnlMain.Size = New System.Drawing.Size(357, 347)
@@ -64,14 +64,14 @@ Partial Class FrmCHSet
         Me.btnCheckALOff.Text = "全てチェックOff"
         Me.btnCheckALOff.UseVisualStyleBackColor = False
         '
-        'CheckedListBox1
+        'lstCH
         '
-        Me.CheckedListBox1.FormattingEnabled = True
-        Me.CheckedListBox1.HorizontalScrollbar = True
-        Me.CheckedListBox1.Location = New System.Drawing.Point(1, 29)
-        Me.CheckedListBox1.Name = "CheckedListBox1"
-        Me.CheckedListBox1.Size = New System.Drawing.Size(351, 312)
-        Me.CheckedListBox1.TabIndex = 0
+        Me.lstCH.FormattingEnabled = True
+        Me.lstCH.HorizontalScrollbar = True
+        Me.lstCH.Location = New System.Drawing.Point(1, 29)
+        Me.lstCH.Name = "lstCH"
+        Me.lstCH.Size = New System.Drawing.Size(351, 312)
+        Me.lstCH.TabIndex = 0
         '
         'btnCancel
         '
@@ -116,7 +116,7 @@ Partial Class FrmCHSet
     Friend WithEvents pnlMain As System.Windows.Forms.Panel
     Friend WithEvents btnCheckALOn As System.Windows.Forms.Button
     Friend WithEvents btnCheckALOff As System.Windows.Forms.Button
-    Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents lstCH As System.Windows.Forms.CheckedListBox
     Friend WithEvents btnCancel As System.Windows.Forms.Button
     Friend WithEvents btnOK As System.Windows.Forms.Button
 End Class

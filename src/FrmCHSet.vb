@@ -17,9 +17,9 @@ Public Class FrmCHSet
         ' Units are numbered from 1, and list item mi - 1 holds unit mi. For example, unit 3 shows
         ' as "03." followed by its name.
         For mi = 1 To G_NumKOKI
-            CheckedListBox1.Items.Add(mi.ToString("00") _
-                                      & "." _
-                                      & G_ChName(mi))
+            lstCH.Items.Add(mi.ToString("00") _
+                            & "." _
+                            & G_ChName(mi))
 
         Next
 
@@ -34,15 +34,15 @@ Public Class FrmCHSet
         For mi = 1 To G_NumKOKI
             If Loc_ONDOKOKI_Flag = 0 Then
                 If G_KOKI_ExistFlag(mi) <> 0 Then
-                    CheckedListBox1.SetItemChecked(mi - 1, True)
+                    lstCH.SetItemChecked(mi - 1, True)
                 Else
-                    CheckedListBox1.SetItemChecked(mi - 1, False)
+                    lstCH.SetItemChecked(mi - 1, False)
                 End If
             Else
                 If G_ONDOKOKI_ExistFlag(mi) <> 0 Then
-                    CheckedListBox1.SetItemChecked(mi - 1, True)
+                    lstCH.SetItemChecked(mi - 1, True)
                 Else
-                    CheckedListBox1.SetItemChecked(mi - 1, False)
+                    lstCH.SetItemChecked(mi - 1, False)
                 End If
             End If
 
@@ -60,7 +60,7 @@ Public Class FrmCHSet
         ' Checked items are counted before any flag is written, so a rejected selection changes
         ' nothing.
         For mi = 1 To G_NumKOKI
-            wkFlag = CheckedListBox1.GetItemChecked(mi - 1)
+            wkFlag = lstCH.GetItemChecked(mi - 1)
             If wkFlag = True Then
                 wkExistCount += 1
             End If
@@ -74,7 +74,7 @@ Public Class FrmCHSet
 
         For mi = 1 To G_NumKOKI
 
-            wkFlag = CheckedListBox1.GetItemChecked(mi - 1)
+            wkFlag = lstCH.GetItemChecked(mi - 1)
 
             ' A checked item stores 1 and an unchecked item stores 0, in the array chosen by the
             ' mode.
@@ -157,7 +157,7 @@ Public Class FrmCHSet
 
         ' Only the list changes here; flags are stored only on OK.
         For mi = 1 To G_NumKOKI
-            CheckedListBox1.SetItemChecked(mi - 1, False)
+            lstCH.SetItemChecked(mi - 1, False)
         Next
 
     End Sub
@@ -167,7 +167,7 @@ Public Class FrmCHSet
         Dim mi As Integer
 
         For mi = 1 To G_NumKOKI
-            CheckedListBox1.SetItemChecked(mi - 1, True)
+            lstCH.SetItemChecked(mi - 1, True)
         Next
 
 

@@ -49,7 +49,7 @@ Public Class FormTests
         Assert.True(frm.IsDisposed)
         Using chset As New FrmCHSet
             chset.Show()
-            Assert.Equal(12, chset.CheckedListBox1.Items.Count)
+            Assert.Equal(12, chset.lstCH.Items.Count)
         End Using
 
         DoLoadSetting()
@@ -86,8 +86,8 @@ Public Class FormTests
         G_IF_ONDOKOKI_Flag = mode
         Dim frm As New FrmCHSet
         frm.Show()
-        Assert.Equal({"01.Pump", "02.", "03."}, frm.CheckedListBox1.Items.Cast(Of String))
-        Assert.Equal({If(mode = 0, 1, 2)}, frm.CheckedListBox1.CheckedIndices.Cast(Of Integer))
+        Assert.Equal({"01.Pump", "02.", "03."}, frm.lstCH.Items.Cast(Of String))
+        Assert.Equal({If(mode = 0, 1, 2)}, frm.lstCH.CheckedIndices.Cast(Of Integer))
 
         Dim before As String = IO.File.ReadAllText(G_SettingFile)
         frm.btnCheckALOff.PerformClick()
@@ -95,8 +95,8 @@ Public Class FormTests
         Assert.False(frm.IsDisposed)
         Assert.Equal(before, IO.File.ReadAllText(G_SettingFile))
 
-        frm.CheckedListBox1.SetItemChecked(0, True)
-        frm.CheckedListBox1.SetItemChecked(1, True)
+        frm.lstCH.SetItemChecked(0, True)
+        frm.lstCH.SetItemChecked(1, True)
         Assert.Empty(CloseDialogs(AddressOf frm.btnOK.PerformClick))
         Assert.True(frm.IsDisposed)
 

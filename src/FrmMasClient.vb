@@ -37,7 +37,7 @@ Public Class FrmMasClient
         txtClientName.Text = G_ClientName(1)
 
         Me.Icon = G_MyIcon
-        Me.BackColor = G_bBackColoer
+        Me.BackColor = G_bBackColor
         lbl01.ForeColor = G_bForeColor
 
         Call DoSwitchingLanguage()

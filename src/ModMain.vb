@@ -10,7 +10,7 @@ Module ModMain
     Public G_MyIcon As Icon = SystemIcons.Application
 
     ' 画面色
-    Public G_bBackColoer As Color = Color.FromArgb(64, 0, 0)
+    Public G_bBackColor As Color = Color.FromArgb(64, 0, 0)
     Public G_bForeColor As Color = Color.White
     Public G_FORMCOL_BACK As Color = Color.FromArgb(64, 0, 0)
     Public G_PNLMAINCOL_BACK As Color = Color.FromArgb(64, 64, 64)

@@ -81,7 +81,6 @@ Public Class FrmCHSet
             If Loc_ONDOKOKI_Flag = 0 Then
                 If wkFlag = True Then
                     G_KOKI_ExistFlag(mi) = 1
-                    wkExistCount += 1
                 Else
                     G_KOKI_ExistFlag(mi) = 0
                 End If
@@ -90,7 +89,6 @@ Public Class FrmCHSet
 
                 If wkFlag = True Then
                     G_ONDOKOKI_ExistFlag(mi) = 1
-                    wkExistCount += 1
                 Else
                     G_ONDOKOKI_ExistFlag(mi) = 0
                 End If
